@@ -1,0 +1,46 @@
+using System;
+using System.Runtime.CompilerServices;
+using System.Runtime.InteropServices;
+
+namespace GARNETOR
+{
+
+    /// <summary>
+    /// Kept out of COM; the signature must stay in step with MouseDblClick on the source interface.
+    /// </summary>
+    [ComVisible(false)]
+    public delegate void __MYOCX_MouseDblClickEventHandler([In][Out] ref short Button, [In][Out] ref int id);
+
+    [ComVisible(false)]
+    public delegate void __MYOCX_MouseDownEventHandler([In][Out] ref short Button, [In][Out] ref int id);
+
+    [ComVisible(false)]
+    public delegate void __MYOCX_MouseUpEventHandler([In][Out] ref short Button, [In][Out] ref int id);
+
+    [ComVisible(false)]
+    public delegate void __MYOCX_TextFindNextClickEventHandler([In][Out][MarshalAs(UnmanagedType.BStr)] ref string sFindNext, [In][Out] ref bool bDown, [In][Out] ref bool bMatchCase, [In][Out] ref bool bWholeWord);
+
+    /// <summary>
+    /// Dispatch-only source interface (InterfaceType 2 is InterfaceIsIDispatch), so the control
+    /// raises each event by DispId; the GUID and DispIds must match its type library or events stop
+    /// arriving.
+    /// </summary>
+    [ComImport, TypeLibType((short)4240), Guid("8DD610B2-7070-4291-B464-F700BC238873"), InterfaceType((short)2)]
+    public interface __MYOCX
+    {
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(1)]
+        void MouseDown([In, Out] ref short Button, [In, Out] ref int id);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(2)]
+        void MouseDblClick([In, Out] ref short Button, [In, Out] ref int id);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(3)]
+        void MouseUp([In, Out] ref short Button, [In, Out] ref int id);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(4)]
+        void TextFindNextClick([In, Out, MarshalAs(UnmanagedType.BStr)] ref string sFindNext, [In, Out] ref bool bDown, [In, Out] ref bool bMatchCase, [In, Out] ref bool bWholeWord);
+        /// <summary>
+        /// Parameters are by-ref, so a handler can write back values the control then sees, for
+        /// example changing the search text or setting bReplaceAll.
+        /// </summary>
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(5)]
+        void TextReplaceClick([In, Out, MarshalAs(UnmanagedType.BStr)] ref string sFindNext, [In, Out, MarshalAs(UnmanagedType.BStr)] ref string sReplaceNext, [In, Out] ref bool bReplaceAll, [In, Out] ref bool bMatchCase, [In, Out] ref bool bWholeWord);
+    }
+}
