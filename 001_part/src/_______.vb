@@ -47,6 +47,12 @@ Module 冲刷计算主模块
     Public frm19 As New Form19
     Public frm20 As New Form20
 
+    '程序入口：安装目录为程序所在目录，主菜单为主窗体
+    Sub Main()
+        anzPath = Application.StartupPath
+        Application.Run(frm2)
+    End Sub
+
     Sub findExcelFile()
         If System.IO.File.Exists(myfile.Remove(myfile.Length - 3, 3) & "xls") Then
             Kill(myfile.Remove(myfile.Length - 3, 3) & "xls")

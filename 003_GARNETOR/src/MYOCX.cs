@@ -20,6 +20,24 @@ namespace GARNETOR
     [ComVisible(false)]
     public delegate void __MYOCX_TextFindNextClickEventHandler([In][Out][MarshalAs(UnmanagedType.BStr)] ref string sFindNext, [In][Out] ref bool bDown, [In][Out] ref bool bMatchCase, [In][Out] ref bool bWholeWord);
 
+    [ComVisible(false)]
+    public delegate void __MYOCX_TextReplaceClickEventHandler([In][Out][MarshalAs(UnmanagedType.BStr)] ref string sFindNext, [In][Out][MarshalAs(UnmanagedType.BStr)] ref string sReplaceNext, [In][Out] ref bool bReplaceAll, [In][Out] ref bool bMatchCase, [In][Out] ref bool bWholeWord);
+
+    [ComVisible(false), ComEventInterface(typeof(__MYOCX), typeof(__MYOCX_EventProvider))]
+    public interface __MYOCX_Event
+    {
+        void add_MouseDown(__MYOCX_MouseDownEventHandler MouseDownDelegate);
+        void remove_MouseDown(__MYOCX_MouseDownEventHandler MouseDownDelegate);
+        void add_MouseDblClick(__MYOCX_MouseDblClickEventHandler MouseDblClickDelegate);
+        void remove_MouseDblClick(__MYOCX_MouseDblClickEventHandler MouseDblClickDelegate);
+        void add_MouseUp(__MYOCX_MouseUpEventHandler MouseUpDelegate);
+        void remove_MouseUp(__MYOCX_MouseUpEventHandler MouseUpDelegate);
+        void add_TextFindNextClick(__MYOCX_TextFindNextClickEventHandler TextFindNextClickDelegate);
+        void remove_TextFindNextClick(__MYOCX_TextFindNextClickEventHandler TextFindNextClickDelegate);
+        void add_TextReplaceClick(__MYOCX_TextReplaceClickEventHandler TextReplaceClickDelegate);
+        void remove_TextReplaceClick(__MYOCX_TextReplaceClickEventHandler TextReplaceClickDelegate);
+    }
+
     /// <summary>
     /// Dispatch-only source interface (InterfaceType 2 is InterfaceIsIDispatch), so the control
     /// raises each event by DispId; the GUID and DispIds must match its type library or events stop
