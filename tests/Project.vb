@@ -37,15 +37,23 @@ Public Module Project
 
     ''' <summary>新建 → Form5 (soil, wide river, ticks) → Form6 (parameters) → 计算冲刷; the results shown.</summary>
     Public Function Calculate(ByVal name As String, ByVal choices As String, ByVal parameters As String, ByVal ParamArray spans() As String) As List(Of String)
+        Return Calculate(name, choices, parameters, Nothing, spans)
+    End Function
+
+    ''' <summary>The same, with a step on Form6 (程序帮助 and a pier-type form) before its 确定.</summary>
+    Public Function Calculate(ByVal name As String, ByVal choices As String, ByVal parameters As String, ByVal help As Action, ByVal ParamArray spans() As String) As List(Of String)
         Dim answers As New List(Of String)
         answers.Add(NewFile(name))
         answers.AddRange(spans)
         Return Results(Ui.Run(Sub()
+                                  LX11 = False
+                                  LX12 = False
                                   frm2.Show()
                                   frm2.MenuItem2.PerformClick()
                                   Fill(frm5, choices)
                                   frm5.Button1.PerformClick()
                                   Fill(frm6, Fields & ";" & parameters)
+                                  If help IsNot Nothing Then help()
                                   frm6.Button1.PerformClick()
                                   Assert.True(frm2.Button1.Visible, "计算冲刷 is not shown")
                                   frm2.Button1.PerformClick()

@@ -181,22 +181,14 @@ Public Class ScourTests
                    frm2.MenuItem2.PerformClick()
                    frm5.ComboBox1.Text = "非粘性土"
                    frm5.CheckBox2.Checked = True
-                   Dim until As Date = Date.Now.AddMilliseconds(1300)
-                   Do While Date.Now < until
-                       Application.DoEvents()
-                       Threading.Thread.Sleep(20)
-                   Loop
+                   Ui.Wait(1300)
                    Assert.True(frm5.CheckBox1.Checked)
                    Assert.True(frm5.ChbHc.Checked)
                    Assert.True(frm5.Chb642.Checked)
                    Assert.True(frm5.Chb652.Checked)
                    Assert.False(frm5.Chb641.Checked)
                    frm5.ComboBox1.Text = "粘性土"
-                   until = Date.Now.AddMilliseconds(700)
-                   Do While Date.Now < until
-                       Application.DoEvents()
-                       Threading.Thread.Sleep(20)
-                   Loop
+                   Ui.Wait(700)
                    Assert.False(frm5.Chb642.Checked)
                    Assert.False(frm5.Chb652.Checked)
                    Assert.True(frm5.ChbHc.Checked)

@@ -89,8 +89,17 @@ Public Module Ui
         Next
     End Sub
 
-    ''' <summary>Clicks a button as the user does.</summary>
-    Public Sub Click(ByVal button As Button)
-        button.PerformClick()
+    ''' <summary>Clicks a control that has no PerformClick, such as a picture box.</summary>
+    Public Sub Click(ByVal control As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Lets the form thread's timers run for a while, as time passes for a user.</summary>
+    Public Sub Wait(ByVal milliseconds As Integer)
+        Dim until As Date = Date.Now.AddMilliseconds(milliseconds)
+        Do While Date.Now < until
+            Application.DoEvents()
+            Thread.Sleep(20)
+        Loop
     End Sub
 End Module

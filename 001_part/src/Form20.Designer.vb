@@ -456,7 +456,7 @@ Partial Class Form20
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "Form20"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "类型10"
         Me.GroupBox2.ResumeLayout(False)
         Me.ResumeLayout(False)

@@ -385,7 +385,7 @@ Partial Class Form22
         Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.Button4)
         Me.Name = "Form22"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "类型12"
         Me.ResumeLayout(False)
 
