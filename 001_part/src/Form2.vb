@@ -446,7 +446,7 @@ Public Class Form2
             Exit Sub
         ElseIf b1 = key Then
             Process2.StartInfo.FileName = myfile
-            Process2.Start()
+            用桌面程序打开(Process2)
         End If
     End Sub
 
@@ -523,7 +523,7 @@ Public Class Form2
         ' The help file is expected directly under anzPath.
         Process1.StartInfo.FileName = anzPath & "\冲刷计算.chm"
 
-        Process1.Start()
+        用桌面程序打开(Process1)
 
     End Sub
 

@@ -263,7 +263,7 @@ Public Class Form30
         ' Opening the report by file name lets the shell open it with the program for its file
         ' type.
         Process1.StartInfo.FileName = myfile
-        Process1.Start()
+        用桌面程序打开(Process1)
 
     End Sub
 

@@ -291,7 +291,7 @@ Public Class Form32
             Process1.StartInfo.FileName = myfile
             ' Starting a process on a file name opens the report in whatever program Windows
             ' associates with that file type.
-            Process1.Start()
+            用桌面程序打开(Process1)
         End If
     End Sub
 

@@ -248,6 +248,13 @@ CONTINUES:
 
     End Sub
 
+    '用桌面的打开程序（xdg-open）打开文件：Mono 不会把文档交给打开程序，故直接启动它
+    Public Sub 用桌面程序打开(ByVal p As Process)
+        p.StartInfo.Arguments = """" & p.StartInfo.FileName & """"
+        p.StartInfo.FileName = "xdg-open"
+        p.Start()
+    End Sub
+
     Public Sub kkFile()
         If System.IO.File.Exists(myfile) Then
             Kill(myfile)
