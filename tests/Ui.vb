@@ -15,7 +15,6 @@ Public Module Ui
     Private ReadOnly ready As New Object
 
     Sub New()
-        Environment.SetEnvironmentVariable("MONO_IOMAP", "all")
         Dim thread As New Thread(AddressOf Loop_)
         thread.IsBackground = True
         thread.SetApartmentState(ApartmentState.STA)
