@@ -1,5 +1,3 @@
-Imports System.Collections.Generic
-
 ''' <summary>文件 › 新建设计水位计算工程: the chooser, channel-only (Form30) and floodplain (Form32) reports.</summary>
 Public Class DesignWaterLevelTests
     ' A wide rectangular channel 100 m across, mc = 40 and ic = 0.0004: at depth h it carries

@@ -1,5 +1,3 @@
-Imports System.IO
-
 ''' <summary>帮助 › 注册, 帮助 and 版本信息, the refusals of 打开 and 另存 unregistered, and the control's events.</summary>
 Public Class HelpMenuTests
 

@@ -1,5 +1,3 @@
-Imports System.Collections.Generic
-
 ''' <summary>
 ''' 程序帮助 for B1 and K§ on Form6: the chooser, each pier-type form filling frm6, and the routines of
 ''' types 10, 11 and 12 run by 计算冲刷.

@@ -1,7 +1,3 @@
-Imports System.Collections.Generic
-Imports System.IO
-Imports System.Text.RegularExpressions
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>

@@ -1,6 +1,3 @@
-Imports System.Collections.Generic
-Imports System.IO
-
 ''' <summary>
 ''' New bridge scour projects from 新建 to 计算冲刷, unregistered: each result comes in a message box,
 ''' checked against the routine's formula worked out for the parameters in Project.Fields.

@@ -1,8 +1,3 @@
-Imports System.Collections.Concurrent
-Imports System.Collections.Generic
-Imports System.Reflection
-Imports System.Threading
-
 ''' <summary>
 ''' Runs test steps on one thread that owns every form, as the program's own thread does, and answers
 ''' the modal windows a step opens: message boxes are read and closed, input boxes and file dialogs
