@@ -59,7 +59,7 @@ Namespace Global.Excel
             Get
                 Dim text As String = ""
                 Values.TryGetValue(row * 65536L + column, text)
-                Return text
+                Return If(text, "")
             End Get
             Set(ByVal value As Object)
                 Dim text As String = CStr(value)
