@@ -57,7 +57,7 @@ Namespace Global.Excel
 
         Public Property Cells(ByVal row As Integer, ByVal column As Integer) As Object
             Get
-                Dim text As String = ""
+                Dim text As String = Nothing
                 Values.TryGetValue(row * 65536L + column, text)
                 Return If(text, "")
             End Get
