@@ -89,6 +89,19 @@ Public Class ScourTests
         Near(Hp642(muUsed:=muMean), Only(shown))
     End Sub
 
+    ' One span of Lo = 20 m gives each routine the μ it takes without unequal spans.
+    <Theory>
+    <InlineData("ComboBox1=非粘性土;Chb642=True;ChbHc=True")>
+    <InlineData("ComboBox1=非粘性土;Chb641=True;ChbHc=True")>
+    <InlineData("ComboBox1=非粘性土;ChbHt=True")>
+    <InlineData("ComboBox1=粘性土;ChbHc=True")>
+    <InlineData("ComboBox1=粘性土;ChbHt=True")>
+    Public Sub ABridgeOfOneSpanTakesItsLength(ByVal choices As String)
+        Dim project As String = "ComboBox2=不是;CheckBox1=True;" & choices
+        Dim equalSpans As Double = Number(Only(Calculate("scourOneSpan", project, "")))
+        Near(equalSpans, Only(Calculate("scourOneSpan", project, "ComboBox2=要考虑", "1", "20")))
+    End Sub
+
     <Fact>
     Public Sub SlowDesignFlowTakesMuAs1()
         Dim shown As List(Of String) = Calculate("scourSlow", NonCohesive & ";Chb642=True", "TxtVp=0.5")
@@ -150,8 +163,10 @@ Public Class ScourTests
     Public Sub Form5RefusesNoPartOrSoilAndForm6RefusesMissingParameters()
         Dim file As String = NewFile("refused")
         Dim shown As List(Of String) = Ui.Run(Sub()
+                                                  Fill(frm6, Fields)
                                                   frm2.Show()
                                                   frm2.MenuItem2.PerformClick()
+                                                  Assert.Equal({"", "", ""}, {frm6.ComboBox1.Text, frm6.ComboBox2.Text, frm6.TextBoxVc.Text})
                                                   frm5.ComboBox1.Text = "非粘性土"
                                                   frm5.ComboBox2.Text = "不是"
                                                   frm5.Button1.PerformClick()

@@ -61,6 +61,9 @@ Public Class Form2
             frm6.TxtDavg.Text = ""
             frm6.TxtVh1.Text = ""
             frm6.TxtKkac.Text = ""
+            frm6.ComboBox1.Text = ""
+            frm6.ComboBox2.Text = ""
+            frm6.TextBoxVc.Text = ""
             frm5.Show()
 
         End If

@@ -1743,10 +1743,10 @@ CONTINUES:
                 If damaoB = True Then
                     mystream.Write("桥共" & FlagKbkNumber & "跨" & vbNewLine)
                 End If
-                If FlagKbkNumber > 1 Then
+                If FlagKbkNumber > 0 Then
                     ReDim mb(FlagKbkNumber - 1)
                 End If
-                If FlagKbkNumber > 1 Then
+                If FlagKbkNumber > 0 Then
                     ReDim ylycpj(FlagKbkNumber - 1)
                 End If
                 beta = 0
@@ -1915,10 +1915,10 @@ CONTINUES:
                 If damaoB = True Then
                     mystream.Write("桥共" & FlagKbkNumber & "跨" & vbNewLine)
                 End If
-                If FlagKbkNumber > 1 Then
+                If FlagKbkNumber > 0 Then
                     ReDim mb(FlagKbkNumber - 1)
                 End If
-                If FlagKbkNumber > 1 Then
+                If FlagKbkNumber > 0 Then
                     ReDim ylycpj(FlagKbkNumber - 1)
                 End If
                 beta = 0
@@ -2064,10 +2064,10 @@ CONTINUES:
                 If damaoB = True Then
                     mystream.Write("桥共" & FlagKbkNumber & "跨" & vbNewLine)
                 End If
-                If FlagKbkNumber > 1 Then
+                If FlagKbkNumber > 0 Then
                     ReDim mb(FlagKbkNumber - 1)
                 End If
-                If FlagKbkNumber > 1 Then
+                If FlagKbkNumber > 0 Then
                     ReDim ylycpj(FlagKbkNumber - 1)
                 End If
                 beta = 0
@@ -2226,10 +2226,10 @@ CONTINUES:
                 If damaoB = True Then
                     mystream.Write("桥共" & FlagKbkNumber & "跨" & vbNewLine)
                 End If
-                If FlagKbkNumber > 1 Then
+                If FlagKbkNumber > 0 Then
                     ReDim mb(FlagKbkNumber - 1)
                 End If
-                If FlagKbkNumber > 1 Then
+                If FlagKbkNumber > 0 Then
                     ReDim ylycpj(FlagKbkNumber - 1)
                 End If
                 beta = 0
@@ -2377,10 +2377,10 @@ CONTINUES:
                 If damaoB = True Then
                     mystream.Write("桥共" & FlagKbkNumber & "跨" & vbNewLine)
                 End If
-                If FlagKbkNumber > 1 Then
+                If FlagKbkNumber > 0 Then
                     ReDim mb(FlagKbkNumber - 1)
                 End If
-                If FlagKbkNumber > 1 Then
+                If FlagKbkNumber > 0 Then
                     ReDim ylycpj(FlagKbkNumber - 1)
                 End If
                 beta = 0
