@@ -87,10 +87,10 @@ Public Class Form32
         HT1 = 0
         HC1 = Hc
         WCXB = Bc1 + Bc2 + Bc
-        ' Example: Bc1=2, Bc=10, Bc2=2 gives a surface width of 14. With Hc=1, R=1. With Hc=2 (14
-        ' < 20), R is area divided by wetted perimeter.
+        ' Example: Bc1=2, Bc=10, Bc2=2 gives a surface width of 14. With Hc=1 and bd=0, R is the
+        ' mean depth 12/14. With Hc=2 (14 < 20), R is area divided by wetted perimeter.
         If WCXB > 10 * HC1 Then  '水面宽度大于平均水深的十倍，水力半径等于平均水深
-            RC = HC1
+            RC = ((WCXB + Bc) * HC1 / 2 - HC1 * bd) / WCXB
         Else
             '水面宽度小于平均水深的十倍，水力半径等于过水面积/湿周
             RC = ((WCXB + Bc) * HC1 / 2 - HC1 * bd) / (Bc + (Bc1 ^ 2 + Hc ^ 2) ^ 0.5 + (Bc2 ^ 2 + Hc ^ 2) ^ 0.5)
@@ -116,8 +116,9 @@ Public Class Form32
         ' Area at full flood depth is the channel trapezoid, plus WCXB*Ht above the bank, minus bd
         ' over the whole depth.
         XB1 = (WCXB + Bc) * Hc / 2 + WCXB * Ht - HC1 * bd
+        ACQD = Bc + (Bc1 ^ 2 + Hc ^ 2) ^ 0.5 + (Bc2 ^ 2 + Hc ^ 2) ^ 0.5 + 2 * Ht
         If WCXB > 10 * HC1 Then '水面宽度大于平均水深的十倍，水力半径等于平均水深
-            RC = HC1
+            RC = XB1 / WCXB
         Else
             '水面宽度小于平均水深的十倍，水力半径等于过水面积/湿周
             RC = XB1 / (Bc + (Bc1 ^ 2 + Hc ^ 2) ^ 0.5 + (Bc2 ^ 2 + Hc ^ 2) ^ 0.5 + 2 * Ht)
@@ -131,8 +132,9 @@ Public Class Form32
         ' Floodplain trapezoid with bottom Btz+SBTY and top BTXB. bd is deducted only from the
         ' channel area, never from At.
         At = (BTXB + Btz + SBTY) * HT2 / 2
+        ATQD = Btz + SBTY + (Bt1 ^ 2 + Ht ^ 2) ^ 0.5 + (SBT2 ^ 2 + Ht ^ 2) ^ 0.5
         If BTXB > 10 * HT2 Then
-            RT = HT2
+            RT = At / BTXB
         Else
             RT = At / (Btz + SBTY + (Bt1 ^ 2 + Ht ^ 2) ^ 0.5 + (SBT2 ^ 2 + Ht ^ 2) ^ 0.5)
         End If
@@ -179,7 +181,7 @@ Public Class Form32
                 ACQD = Bc + (Bc1 ^ 2 + Hc ^ 2) ^ 0.5 + (Bc2 ^ 2 + Hc ^ 2) ^ 0.5 + 2 * (HC1 - Hc)
                 ' Same wide-section rule as for bank-full flow, applied to the total depth HC1.
                 If WCXB > 10 * HC1 Then
-                    RC = HC1
+                    RC = XB1 / WCXB
                 Else
                     RC = XB1 / ACQD
                 End If
@@ -196,7 +198,7 @@ Public Class Form32
                 ' consistent with BTXB and At.
                 ATQD = Btz + SBTY + ((Bt1 * HT2 / Ht) ^ 2 + HT2 ^ 2) ^ 0.5 + ((SBT2 * HT2 / Ht) ^ 2 + HT2 ^ 2) ^ 0.5
                 If BTXB > 10 * HT2 Then
-                    RT = HT2
+                    RT = At / BTXB
                 Else
                     RT = At / ATQD
                 End If
