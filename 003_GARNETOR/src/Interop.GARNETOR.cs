@@ -59,11 +59,12 @@ namespace GARNETOR
         
         public void remove_TextReplaceClick(__MYOCX_TextReplaceClickEventHandler TextReplaceClickDelegate)
         {
-            	// Assumes an add has run before. Until then the sink list is null.
+            	// Before the first add, or after the last removal, the sink list is null and nothing
+            	// is removed.
             	lock (this)
             	{
                 		// Count of sinks of every event kind, taken before the removal below.
-                		int tmp = m_aEventSinkHelpers.Count;
+                		int tmp = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 		for (int i = 0;(i < tmp); i = (i + 1))
                 		{
                     			__MYOCX_SinkHelper tmp2 = ((__MYOCX_SinkHelper)(m_aEventSinkHelpers[i]));
@@ -118,7 +119,7 @@ namespace GARNETOR
         {
             	lock (this)
             	{
-                		int tmp = m_aEventSinkHelpers.Count;
+                		int tmp = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 		for (int i = 0;(i < tmp); i = (i + 1))
                 		{
                     			__MYOCX_SinkHelper tmp2 = ((__MYOCX_SinkHelper)(m_aEventSinkHelpers[i]));
@@ -162,7 +163,7 @@ namespace GARNETOR
         {
             	lock (this)
             	{
-                		int tmp = m_aEventSinkHelpers.Count;
+                		int tmp = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 		for (int i = 0;(i < tmp); i = (i + 1))
                 		{
                     			__MYOCX_SinkHelper tmp2 = ((__MYOCX_SinkHelper)(m_aEventSinkHelpers[i]));
@@ -206,7 +207,7 @@ namespace GARNETOR
         {
             	lock (this)
             	{
-                		int tmp = m_aEventSinkHelpers.Count;
+                		int tmp = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 		for (int i = 0;(i < tmp); i = (i + 1))
                 		{
                     			__MYOCX_SinkHelper tmp2 = ((__MYOCX_SinkHelper)(m_aEventSinkHelpers[i]));
@@ -250,7 +251,7 @@ namespace GARNETOR
         {
             	lock (this)
             	{
-                		int tmp = m_aEventSinkHelpers.Count;
+                		int tmp = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
                 		for (int i = 0;(i < tmp); i = (i + 1))
                 		{
                     			__MYOCX_SinkHelper tmp2 = ((__MYOCX_SinkHelper)(m_aEventSinkHelpers[i]));
