@@ -121,7 +121,7 @@ Public Class Form32
             RC = XB1 / WCXB
         Else
             '水面宽度小于平均水深的十倍，水力半径等于过水面积/湿周
-            RC = XB1 / (Bc + (Bc1 ^ 2 + Hc ^ 2) ^ 0.5 + (Bc2 ^ 2 + Hc ^ 2) ^ 0.5 + 2 * Ht)
+            RC = XB1 / ACQD
         End If
         '计算河槽+河滩都过流时河槽的流速
         WCHC = mc * RC ^ (2 / 3) * ic ^ 0.5
@@ -136,7 +136,7 @@ Public Class Form32
         If BTXB > 10 * HT2 Then
             RT = At / BTXB
         Else
-            RT = At / (Btz + SBTY + (Bt1 ^ 2 + Ht ^ 2) ^ 0.5 + (SBT2 ^ 2 + Ht ^ 2) ^ 0.5)
+            RT = At / ATQD
         End If
         WTHT = mt * RT ^ (2 / 3) * it ^ 0.5
         QT1 = WTHT * At  '河槽+河滩都过流时河滩的流量
