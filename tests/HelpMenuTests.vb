@@ -3,24 +3,24 @@ Public Class HelpMenuTests
 
     <Fact>
     Public Sub RegisterShowsThisMachinesCodeAndRefusesAWrongRegistrationCode()
-        Dim shown As System.Collections.Generic.List(Of String) = Ui.Run(Sub()
-                                                                             frm2.Show()
-                                                                             frm2.MenuItem7.PerformClick()
-                                                                             Assert.True(frm3.Visible)
-                                                                             Assert.False(frm2.Visible)
-                                                                             Assert.False(frm3.AxMYOCX2.Visible)
-                                                                             Dim disk As String = frm3.AxMYOCX2.F_PC_DISK_获取硬盘出厂ID号(0)
-                                                                             Dim id As String = If(disk <> "", disk, frm3.AxMYOCX2.F_NET_获取网卡MAC()).ToUpper().Trim().Substring(0, 8)
-                                                                             Dim digits As String = ""
-                                                                             For Each letter As Char In id
-                                                                                 digits &= Asc(letter)
-                                                                             Next
-                                                                             Assert.Equal(Hex(CStr(CDbl(digits) + 5468699)).TrimStart("0"c), frm3.TextBox2.Text)
-                                                                             frm3.TextBox1.Text = "1234ABCD"
-                                                                             frm3.Button1.PerformClick()
-                                                                             frm3.Button2.PerformClick()
-                                                                             Assert.True(frm2.Visible)
-                                                                         End Sub)
+        Dim shown As List(Of String) = Ui.Run(Sub()
+                                                  frm2.Show()
+                                                  frm2.MenuItem7.PerformClick()
+                                                  Assert.True(frm3.Visible)
+                                                  Assert.False(frm2.Visible)
+                                                  Assert.False(frm3.AxMYOCX2.Visible)
+                                                  Dim disk As String = frm3.AxMYOCX2.F_PC_DISK_获取硬盘出厂ID号(0)
+                                                  Dim id As String = If(disk <> "", disk, frm3.AxMYOCX2.F_NET_获取网卡MAC()).ToUpper().Trim().Substring(0, 8)
+                                                  Dim digits As String = ""
+                                                  For Each letter As Char In id
+                                                      digits &= Asc(letter)
+                                                  Next
+                                                  Assert.Equal(Hex(CStr(CDbl(digits) + 5468699)).TrimStart("0"c), frm3.TextBox2.Text)
+                                                  frm3.TextBox1.Text = "1234ABCD"
+                                                  frm3.Button1.PerformClick()
+                                                  frm3.Button2.PerformClick()
+                                                  Assert.True(frm2.Visible)
+                                              End Sub)
         Assert.Equal(New String() {"注册码错误，请购买正确的注册码，重新注册！"}, shown.ToArray())
         Assert.False(damaoB)
         Assert.False(IO.File.Exists(Path.Combine(anzPath, "damao.dll")))
@@ -40,10 +40,10 @@ Public Class HelpMenuTests
 
     <Fact>
     Public Sub OpenAndSaveAsRefuseAnUnregisteredUser()
-        Dim shown As System.Collections.Generic.List(Of String) = Results(Ui.Run(Sub()
-                                                                                     frm2.MenuItem3.PerformClick()
-                                                                                     frm2.MenuItem4.PerformClick()
-                                                                                 End Sub))
+        Dim shown As List(Of String) = Results(Ui.Run(Sub()
+                                                          frm2.MenuItem3.PerformClick()
+                                                          frm2.MenuItem4.PerformClick()
+                                                      End Sub))
         Assert.Equal(New String() {"您还未注册，不能使用该功能，请注册后使用！", "您未注册，不能使用该功能，请注册后使用！"}, shown.ToArray())
     End Sub
 
