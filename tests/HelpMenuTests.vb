@@ -20,10 +20,13 @@ Public Class HelpMenuTests
                                                   frm3.Button1.PerformClick()
                                                   frm3.Button2.PerformClick()
                                                   Assert.True(frm2.Visible)
+                                                  ' Read here on the form thread: a test body that names the module's
+                                                  ' fields can have Mono build the module, and every form, on the test
+                                                  ' thread, where their timers never tick.
+                                                  Assert.False(damaoB)
+                                                  Assert.False(IO.File.Exists(Path.Combine(anzPath, "damao.dll")))
                                               End Sub)
         Assert.Equal(New String() {"注册码错误，请购买正确的注册码，重新注册！"}, shown.ToArray())
-        Assert.False(damaoB)
-        Assert.False(IO.File.Exists(Path.Combine(anzPath, "damao.dll")))
     End Sub
 
     <Fact>
