@@ -1,6 +1,3 @@
-Imports System.Drawing.Printing
-Imports CrystalDecisions.ReportSource
-Imports CrystalDecisions.Shared
 Public Class Form19
     Inherits System.Windows.Forms.Form
 
@@ -21,10 +18,10 @@ Public Class Form19
     ''' gives 2.25. Val reads blank text as 0.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        冲刷计算主模块.frm6.TxtB1.Text = Val(TxtD.Text)
-        冲刷计算主模块.frm6.TxtKkac.Text = Val(TxtKkac1.Text) * (1 + 5 * ((Val(TxtM.Text) - 1) * Val(TxtD.Text) / Val(TxtBm.Text)) ^ 2)
+        frm6.TxtB1.Text = Val(TxtD.Text)
+        frm6.TxtKkac.Text = Val(TxtKkac1.Text) * (1 + 5 * ((Val(TxtM.Text) - 1) * Val(TxtD.Text) / Val(TxtBm.Text)) ^ 2)
         Me.Hide()
-        冲刷计算主模块.frm6.Show()
+        frm6.Show()
     End Sub
 
     ''' <summary>
@@ -32,6 +29,6 @@ Public Class Form19
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Me.Hide()
-        冲刷计算主模块.frm10.Show()
+        frm10.Show()
     End Sub
 End Class
