@@ -30,8 +30,8 @@ Public Class Form21
         lx11hby = hby
         lx11d = d
         frm6.Label29.Text = "按""类型11""计算局部冲刷"
-        frm6.TxtB1.Text = CDbl(d)
-        frm6.TxtKkac.Text = CInt(1)
+        frm6.TxtB1.Text = d
+        frm6.TxtKkac.Text = 1
         Me.Hide()
         frm6.Show()
     End Sub

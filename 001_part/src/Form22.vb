@@ -53,8 +53,8 @@ Public Class Form22
             ' The formula uses hФ/h from the typed depths, not the chart value in TxtHФh. With
             ' Kh2=0.5, hФ/h=0.5, Ф/B1=0.5 it gives about 1.30.
             lx12kzh = 1.22 * Kh2 * (1 + hFh / h) + 1.18 * (Fh / B1) ^ 0.6 * hFh / h
-            frm6.TxtB1.Text = CDbl(B1)
-            frm6.TxtKkac.Text = CInt(1)
+            frm6.TxtB1.Text = B1
+            frm6.TxtKkac.Text = 1
 
             ' The log is opened in append mode, so earlier entries are kept.
             mystream = New System.IO.StreamWriter(myfile, True)
@@ -93,7 +93,7 @@ Public Class Form22
         xx = (p5.X - p1.X) * 1 / (p2.X - p1.X)          '鼠标所在处的X坐标。
         ' Measured upward from the bottom edge because screen Y grows downward.
         yy = (p3.Y - p5.Y) * 1 / (p3.Y - p1.Y) + 0      '鼠标所在处的Y坐标。
-        ToolTip1.SetToolTip(PictureBox1, "hФ/h=" & CStr(xx) & "度时    Kh2=" & CStr(yy))
+        ToolTip1.SetToolTip(PictureBox1, "hФ/h=" & xx & "度时    Kh2=" & yy)
     End Sub
 
     '设置窗体加载后的位置。

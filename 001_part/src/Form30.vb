@@ -175,7 +175,7 @@ Public Class Form30
         ' The full-depth flow is the largest this section can carry, so the search below only
         ' starts when the design flow fits within the bank depth Hc.
         If Qc < Qp Then
-            MsgBox("所给河槽断面不够通过设计流量，请增加河槽深度Hc重算,所给河道最大可通过流量为：" & CStr(Qc) & "立方米/秒，小于设计流量：" & CStr(Qp) & "立方米/秒。请重输入：Bc1、Bc2、Hc")
+            MsgBox("所给河槽断面不够通过设计流量，请增加河槽深度Hc重算,所给河道最大可通过流量为：" & Qc & "立方米/秒，小于设计流量：" & Qp & "立方米/秒。请重输入：Bc1、Bc2、Hc")
             Me.Hide()
             frm30.Show()
             Exit Sub
@@ -231,31 +231,31 @@ Public Class Form30
         sR.Write(vbCrLf)
         sR.Write("已知条件：" & vbCrLf)
         sR.Write("          河道只有河槽过流" & vbCrLf)
-        sR.Write("          河道设计流量Qp=" & CStr(Qp) & "立方米/秒" & vbCrLf)
-        sR.Write("          河道河槽洪水糙率系数mc=1/n=" & CStr(mc) & vbCrLf)
-        sR.Write("          河道河槽洪水比降（或河底纵坡）ic=" & CStr(ic) & vbCrLf)
-        sR.Write("          河道Bc1=" & CStr(bc1) & "米" & vbCrLf)
-        sR.Write("          河道Bc=" & CStr(bc) & "米" & vbCrLf)
-        sR.Write("          河道Bc2=" & CStr(bc2) & "米" & vbCrLf)
-        sR.Write("          河道Hc=" & CStr(hc) & "米" & vbCrLf)
-        sR.Write("          所有桥墩、台阻水宽度Bd=" & CStr(bd) & "米" & vbCrLf)
+        sR.Write("          河道设计流量Qp=" & Qp & "立方米/秒" & vbCrLf)
+        sR.Write("          河道河槽洪水糙率系数mc=1/n=" & mc & vbCrLf)
+        sR.Write("          河道河槽洪水比降（或河底纵坡）ic=" & ic & vbCrLf)
+        sR.Write("          河道Bc1=" & bc1 & "米" & vbCrLf)
+        sR.Write("          河道Bc=" & bc & "米" & vbCrLf)
+        sR.Write("          河道Bc2=" & bc2 & "米" & vbCrLf)
+        sR.Write("          河道Hc=" & hc & "米" & vbCrLf)
+        sR.Write("          所有桥墩、台阻水宽度Bd=" & bd & "米" & vbCrLf)
         sR.Write(vbCrLf)
         sR.Write(vbCrLf)
         sR.Write("计算结果：" & vbCrLf)
-        sR.Write("          该河道设计水位为：Hp=" & CStr(hp) & "米" & vbCrLf)
-        sR.Write("          设计水位处河道水面宽为：L=" & CStr(Lc) & "米" & vbCrLf)
+        sR.Write("          该河道设计水位为：Hp=" & hp & "米" & vbCrLf)
+        sR.Write("          设计水位处河道水面宽为：L=" & Lc & "米" & vbCrLf)
         sR.Write("          其中：" & vbCrLf)
-        sR.Write("             过水面积（扣除桥墩、台阻水）：A=" & CStr(Ac) & "平方米" & vbCrLf)
-        sR.Write("             湿周：XL=" & CStr(XLc) & "米" & vbCrLf)
+        sR.Write("             过水面积（扣除桥墩、台阻水）：A=" & Ac & "平方米" & vbCrLf)
+        sR.Write("             湿周：XL=" & XLc & "米" & vbCrLf)
         ' Uses the final depth and width from the loop, so the wording matches the branch that
         ' produced Rc.
         If Lc > (10 * hp1) Then
-            sR.Write("             水面宽度大于平均水深的十倍，水力半径等于平均水深：R=" & CStr(Rc) & "米" & vbCrLf)
+            sR.Write("             水面宽度大于平均水深的十倍，水力半径等于平均水深：R=" & Rc & "米" & vbCrLf)
         Else
-            sR.Write("             水面宽度小于平均水深的十倍，水力半径等于过水面积/湿周：R=" & CStr(Rc) & "米" & vbCrLf)
+            sR.Write("             水面宽度小于平均水深的十倍，水力半径等于过水面积/湿周：R=" & Rc & "米" & vbCrLf)
         End If
-        sR.Write("             用谢才-满宁公式计算河道平均流速：Vc=mc Rc^(2/3) ic^(1/2)=" & CStr(Vc) & "米/秒" & vbCrLf)
-        sR.Write("             在河槽设计水深为：" & CStr(hp) & "时河槽流量：Qc=A Vc=" & CStr(Qc) & "立方米/秒接近河道设计流量：Qp=" & CStr(Qp) & "立方米/秒" & vbCrLf)
+        sR.Write("             用谢才-满宁公式计算河道平均流速：Vc=mc Rc^(2/3) ic^(1/2)=" & Vc & "米/秒" & vbCrLf)
+        sR.Write("             在河槽设计水深为：" & hp & "时河槽流量：Qc=A Vc=" & Qc & "立方米/秒接近河道设计流量：Qp=" & Qp & "立方米/秒" & vbCrLf)
         sR.Write("             由河槽设计水深+壅水高+桥下净空+上部结构厚，即可确定桥面设计标高。" & vbCrLf)
         sR.Write("             注意：由桥面标高确定的桥梁净长要符合《公路工程水文勘测设计规范》（JTG C30-2002）中：6.2桥孔长度 一节中关于桥孔最小净长的要求。" & vbCrLf)
         sR.Write("----------结束------------" & vbCrLf)
