@@ -150,7 +150,7 @@ Public Class Form30
         Ac = 0
         Rc = 0
 
-        Dim Accc As Double
+        Dim hpLast As Double
         Vc = 0
         XLc = 0
 
@@ -181,21 +181,19 @@ Public Class Form30
             Exit Sub
         End If
 
-        ' Accc carries the previous trial depth and starts at the full depth Hc.
-        Accc = hc
-        Dim deta_q As Double
-        deta_q = Qp
+        ' hpLast carries the previous trial depth and starts at the full depth Hc.
+        hpLast = hc
         ' Stops once the channel flow is within one thousandth of the design flow, e.g. Qp = 500
         ' stops when |Qp - Qc| <= 0.5.
-        Do While Math.Abs(Qp - Qc) > deta_q / 1000
+        Do While Math.Abs(Qp - Qc) > Qp / 1000
             ' Too much flow halves the depth and too little raises it by half, always relative to
             ' the previous depth, e.g. hc = 4 gives 2, then 3 if 2 carries too little.
             If Qc > Qp Then
-                hp1 = Accc / 2
+                hp1 = hpLast / 2
             Else
-                hp1 = Accc + Accc / 2
+                hp1 = hpLast + hpLast / 2
             End If
-            Accc = hp1
+            hpLast = hp1
             ' The side widths Bc1 and Bc2 are entered at the full depth Hc, so they scale linearly
             ' with the trial depth, e.g. Bc1 = 6, Hc = 4, depth 2 gives a side width of 3.
             Lc = bc + bc1 * hp1 / hc + bc2 * hp1 / hc
@@ -215,8 +213,7 @@ Public Class Form30
         Dim str As String = CStr(Now())
         Dim sR As IO.StreamWriter
         ' The old report is removed first, so the appending writer below starts an empty file.
-        Dim ReturnCode As Boolean = IO.File.Exists(myfile)
-        If ReturnCode Then
+        If IO.File.Exists(myfile) Then
             Kill(myfile)
         End If
 

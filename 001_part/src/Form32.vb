@@ -41,7 +41,6 @@ Public Class Form32
         Dim Hp As Double     '设计水位
         Dim WCXB, BTXB As Double '河槽、河滩水面宽
         Dim temp As String
-        Dim fexists As Boolean
         Dim sw As System.IO.StreamWriter
         Dim HC1, HT1, HT2 As Double '河槽水深，上次试算水深，河滩水深
         Try
@@ -210,8 +209,7 @@ Public Class Form32
             Hp = HC1 '此时的设计水位
             '打开文件，输出结果
             temp = CStr(Now)
-            fexists = System.IO.File.Exists(myfile)
-            If fexists = True Then
+            If System.IO.File.Exists(myfile) Then
                 Kill(myfile)
             End If
             ' The old report is deleted first, so this append-mode writer starts from an empty
