@@ -10,13 +10,13 @@ Public Module Ui
     Private ReadOnly ready As New Object
 
     Sub New()
-        Dim thread As New Thread(AddressOf Loop_)
+        Dim thread As New Thread(AddressOf RunSteps)
         thread.IsBackground = True
         thread.SetApartmentState(ApartmentState.STA)
         thread.Start()
     End Sub
 
-    Private Sub Loop_()
+    Private Sub RunSteps()
         For Each item As Action In work.GetConsumingEnumerable()
             item()
         Next
