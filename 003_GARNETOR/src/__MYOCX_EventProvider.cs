@@ -18,14 +18,14 @@ namespace GARNETOR
         
         private void Init()
         {
-            	UCOMIConnectionPoint tmp = null;
+            	UCOMIConnectionPoint connectionPoint = null;
             	// Interface ID of the event source interface asked of the container. It is built
             	// once per Init call.
-            	System.Guid tmp2 = new System.Guid(new byte[] {178, 16, 214, 141, 112, 112, 145, 66, 180, 100, 247, 0, 188, 35, 136, 115});
+            	System.Guid iid = new System.Guid(new byte[] {178, 16, 214, 141, 112, 112, 145, 66, 180, 100, 247, 0, 188, 35, 136, 115});
             	
-            	m_ConnectionPointContainer.FindConnectionPoint(ref tmp2, out tmp);
+            	m_ConnectionPointContainer.FindConnectionPoint(ref iid, out connectionPoint);
             	
-            	m_ConnectionPoint = ((UCOMIConnectionPoint)(tmp));
+            	m_ConnectionPoint = connectionPoint;
             	
             	// A new list replaces the null one left by the last removal, so a later add starts
             	// empty.
@@ -44,16 +44,16 @@ namespace GARNETOR
                 		{
                 			this.Init();
                 		}
-                		__MYOCX_SinkHelper tmp = new __MYOCX_SinkHelper();
-                		int tmp2 = 0;
+                		__MYOCX_SinkHelper sinkHelper = new __MYOCX_SinkHelper();
+                		int cookie = 0;
                 		// Advise returns the cookie that Unadvise later needs. Without the stored
                 		// cookie this sink could never be disconnected.
-                		m_ConnectionPoint.Advise(tmp, out tmp2);
-                		tmp.m_dwCookie = tmp2;
+                		m_ConnectionPoint.Advise(sinkHelper, out cookie);
+                		sinkHelper.m_dwCookie = cookie;
                 		// Each sink carries exactly one delegate and the other delegate fields
                 		// stay null. That is how removal tells sinks of different events apart.
-                		tmp.m_TextReplaceClickDelegate = TextReplaceClickDelegate;
-                		m_aEventSinkHelpers.Add(tmp);
+                		sinkHelper.m_TextReplaceClickDelegate = TextReplaceClickDelegate;
+                		m_aEventSinkHelpers.Add(sinkHelper);
             	}
         }
         
@@ -64,26 +64,24 @@ namespace GARNETOR
             	lock (this)
             	{
                 		// Count of sinks of every event kind, taken before the removal below.
-                		int tmp = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
-                		for (int i = 0;(i < tmp); i = (i + 1))
+                		int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
+                		for (int i = 0;(i < count); i = (i + 1))
                 		{
-                    			__MYOCX_SinkHelper tmp2 = ((__MYOCX_SinkHelper)(m_aEventSinkHelpers[i]));
+                    			__MYOCX_SinkHelper sinkHelper = ((__MYOCX_SinkHelper)(m_aEventSinkHelpers[i]));
                     			// Only the first matching sink is removed. Adding the same
                     			// delegate twice advises two sinks, so it takes two removes to
                     			// drop both.
-                    			if ((((tmp2.m_TextReplaceClickDelegate != null) 
-                                        && tmp2.m_TextReplaceClickDelegate.Equals(TextReplaceClickDelegate)) 
-                                        == true))
+                    			if (sinkHelper.m_TextReplaceClickDelegate != null && sinkHelper.m_TextReplaceClickDelegate.Equals(TextReplaceClickDelegate))
                     			{
                         				// The loop breaks right after RemoveAt, so the shifted
                         				// indexes are never read.
                         				m_aEventSinkHelpers.RemoveAt(i);
-                        				m_ConnectionPoint.Unadvise(tmp2.m_dwCookie);
+                        				m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
                         				// Other sinks, of this or any other event, still need the
                         				// connection point. For example, with a count of 3 there
                         				// are 2 left and the point stays. With a count of 1 none
                         				// are left, and the point is released.
-                        				if ((tmp > 1))
+                        				if ((count > 1))
                         				{
                             					break;
                         				}
@@ -106,12 +104,12 @@ namespace GARNETOR
                 		{
                 			this.Init();
                 		}
-                		__MYOCX_SinkHelper tmp = new __MYOCX_SinkHelper();
-                		int tmp2 = 0;
-                		m_ConnectionPoint.Advise(tmp, out tmp2);
-                		tmp.m_dwCookie = tmp2;
-                		tmp.m_TextFindNextClickDelegate = TextFindNextClickDelegate;
-                		m_aEventSinkHelpers.Add(tmp);
+                		__MYOCX_SinkHelper sinkHelper = new __MYOCX_SinkHelper();
+                		int cookie = 0;
+                		m_ConnectionPoint.Advise(sinkHelper, out cookie);
+                		sinkHelper.m_dwCookie = cookie;
+                		sinkHelper.m_TextFindNextClickDelegate = TextFindNextClickDelegate;
+                		m_aEventSinkHelpers.Add(sinkHelper);
             	}
         }
         
@@ -119,17 +117,15 @@ namespace GARNETOR
         {
             	lock (this)
             	{
-                		int tmp = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
-                		for (int i = 0;(i < tmp); i = (i + 1))
+                		int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
+                		for (int i = 0;(i < count); i = (i + 1))
                 		{
-                    			__MYOCX_SinkHelper tmp2 = ((__MYOCX_SinkHelper)(m_aEventSinkHelpers[i]));
-                    			if ((((tmp2.m_TextFindNextClickDelegate != null) 
-                                        && tmp2.m_TextFindNextClickDelegate.Equals(TextFindNextClickDelegate)) 
-                                        == true))
+                    			__MYOCX_SinkHelper sinkHelper = ((__MYOCX_SinkHelper)(m_aEventSinkHelpers[i]));
+                    			if (sinkHelper.m_TextFindNextClickDelegate != null && sinkHelper.m_TextFindNextClickDelegate.Equals(TextFindNextClickDelegate))
                     			{
                         				m_aEventSinkHelpers.RemoveAt(i);
-                        				m_ConnectionPoint.Unadvise(tmp2.m_dwCookie);
-                        				if ((tmp > 1))
+                        				m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+                        				if ((count > 1))
                         				{
                             					break;
                         				}
@@ -150,12 +146,12 @@ namespace GARNETOR
                 		{
                 			this.Init();
                 		}
-                		__MYOCX_SinkHelper tmp = new __MYOCX_SinkHelper();
-                		int tmp2 = 0;
-                		m_ConnectionPoint.Advise(tmp, out tmp2);
-                		tmp.m_dwCookie = tmp2;
-                		tmp.m_MouseUpDelegate = MouseUpDelegate;
-                		m_aEventSinkHelpers.Add(tmp);
+                		__MYOCX_SinkHelper sinkHelper = new __MYOCX_SinkHelper();
+                		int cookie = 0;
+                		m_ConnectionPoint.Advise(sinkHelper, out cookie);
+                		sinkHelper.m_dwCookie = cookie;
+                		sinkHelper.m_MouseUpDelegate = MouseUpDelegate;
+                		m_aEventSinkHelpers.Add(sinkHelper);
             	}
         }
         
@@ -163,17 +159,15 @@ namespace GARNETOR
         {
             	lock (this)
             	{
-                		int tmp = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
-                		for (int i = 0;(i < tmp); i = (i + 1))
+                		int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
+                		for (int i = 0;(i < count); i = (i + 1))
                 		{
-                    			__MYOCX_SinkHelper tmp2 = ((__MYOCX_SinkHelper)(m_aEventSinkHelpers[i]));
-                    			if ((((tmp2.m_MouseUpDelegate != null) 
-                                        && tmp2.m_MouseUpDelegate.Equals(MouseUpDelegate)) 
-                                        == true))
+                    			__MYOCX_SinkHelper sinkHelper = ((__MYOCX_SinkHelper)(m_aEventSinkHelpers[i]));
+                    			if (sinkHelper.m_MouseUpDelegate != null && sinkHelper.m_MouseUpDelegate.Equals(MouseUpDelegate))
                     			{
                         				m_aEventSinkHelpers.RemoveAt(i);
-                        				m_ConnectionPoint.Unadvise(tmp2.m_dwCookie);
-                        				if ((tmp > 1))
+                        				m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+                        				if ((count > 1))
                         				{
                             					break;
                         				}
@@ -194,12 +188,12 @@ namespace GARNETOR
                 		{
                 			this.Init();
                 		}
-                		__MYOCX_SinkHelper tmp = new __MYOCX_SinkHelper();
-                		int tmp2 = 0;
-                		m_ConnectionPoint.Advise(tmp, out tmp2);
-                		tmp.m_dwCookie = tmp2;
-                		tmp.m_MouseDblClickDelegate = MouseDblClickDelegate;
-                		m_aEventSinkHelpers.Add(tmp);
+                		__MYOCX_SinkHelper sinkHelper = new __MYOCX_SinkHelper();
+                		int cookie = 0;
+                		m_ConnectionPoint.Advise(sinkHelper, out cookie);
+                		sinkHelper.m_dwCookie = cookie;
+                		sinkHelper.m_MouseDblClickDelegate = MouseDblClickDelegate;
+                		m_aEventSinkHelpers.Add(sinkHelper);
             	}
         }
         
@@ -207,17 +201,15 @@ namespace GARNETOR
         {
             	lock (this)
             	{
-                		int tmp = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
-                		for (int i = 0;(i < tmp); i = (i + 1))
+                		int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
+                		for (int i = 0;(i < count); i = (i + 1))
                 		{
-                    			__MYOCX_SinkHelper tmp2 = ((__MYOCX_SinkHelper)(m_aEventSinkHelpers[i]));
-                    			if ((((tmp2.m_MouseDblClickDelegate != null) 
-                                        && tmp2.m_MouseDblClickDelegate.Equals(MouseDblClickDelegate)) 
-                                        == true))
+                    			__MYOCX_SinkHelper sinkHelper = ((__MYOCX_SinkHelper)(m_aEventSinkHelpers[i]));
+                    			if (sinkHelper.m_MouseDblClickDelegate != null && sinkHelper.m_MouseDblClickDelegate.Equals(MouseDblClickDelegate))
                     			{
                         				m_aEventSinkHelpers.RemoveAt(i);
-                        				m_ConnectionPoint.Unadvise(tmp2.m_dwCookie);
-                        				if ((tmp > 1))
+                        				m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+                        				if ((count > 1))
                         				{
                             					break;
                         				}
@@ -238,12 +230,12 @@ namespace GARNETOR
                 		{
                 			this.Init();
                 		}
-                		__MYOCX_SinkHelper tmp = new __MYOCX_SinkHelper();
-                		int tmp2 = 0;
-                		m_ConnectionPoint.Advise(tmp, out tmp2);
-                		tmp.m_dwCookie = tmp2;
-                		tmp.m_MouseDownDelegate = MouseDownDelegate;
-                		m_aEventSinkHelpers.Add(tmp);
+                		__MYOCX_SinkHelper sinkHelper = new __MYOCX_SinkHelper();
+                		int cookie = 0;
+                		m_ConnectionPoint.Advise(sinkHelper, out cookie);
+                		sinkHelper.m_dwCookie = cookie;
+                		sinkHelper.m_MouseDownDelegate = MouseDownDelegate;
+                		m_aEventSinkHelpers.Add(sinkHelper);
             	}
         }
         
@@ -251,17 +243,15 @@ namespace GARNETOR
         {
             	lock (this)
             	{
-                		int tmp = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
-                		for (int i = 0;(i < tmp); i = (i + 1))
+                		int count = (m_aEventSinkHelpers == null) ? 0 : m_aEventSinkHelpers.Count;
+                		for (int i = 0;(i < count); i = (i + 1))
                 		{
-                    			__MYOCX_SinkHelper tmp2 = ((__MYOCX_SinkHelper)(m_aEventSinkHelpers[i]));
-                    			if ((((tmp2.m_MouseDownDelegate != null) 
-                                        && tmp2.m_MouseDownDelegate.Equals(MouseDownDelegate)) 
-                                        == true))
+                    			__MYOCX_SinkHelper sinkHelper = ((__MYOCX_SinkHelper)(m_aEventSinkHelpers[i]));
+                    			if (sinkHelper.m_MouseDownDelegate != null && sinkHelper.m_MouseDownDelegate.Equals(MouseDownDelegate))
                     			{
                         				m_aEventSinkHelpers.RemoveAt(i);
-                        				m_ConnectionPoint.Unadvise(tmp2.m_dwCookie);
-                        				if ((tmp > 1))
+                        				m_ConnectionPoint.Unadvise(sinkHelper.m_dwCookie);
+                        				if ((count > 1))
                         				{
                             					break;
                         				}
