@@ -9,8 +9,8 @@ namespace GARNETOR
 	public sealed class __MYOCX_SinkHelper : __MYOCX
 	{
 		/// <summary>
-		/// Starts at 0 and is never set or read by the code shown here; a value of 0 means no
-		/// connection cookie has been recorded.
+		/// The cookie the connection point's Advise returned for this sink, which Unadvise takes
+		/// back; 0 until the event provider sets it.
 		/// </summary>
 		public int m_dwCookie;
 		/// <summary>
@@ -31,39 +31,39 @@ namespace GARNETOR
 		/// All arguments are passed by ref, so a handler can overwrite them and the caller sees the
 		/// new values.
 		/// </summary>
-		public void TextReplaceClick(ref string FindStr, ref string ReplaceStr, ref bool ReplaceAll, ref bool MatchCase, ref bool WholeWord)
+		public void TextReplaceClick(ref string sFindNext, ref string sReplaceNext, ref bool bReplaceAll, ref bool bMatchCase, ref bool bWholeWord)
 		{
 			// The field is checked for null before the call, so an event can arrive before a
 			// handler is attached.
 			if (m_TextReplaceClickDelegate != null)
-				m_TextReplaceClickDelegate(ref FindStr, ref ReplaceStr, ref ReplaceAll, ref MatchCase, ref WholeWord);
+				m_TextReplaceClickDelegate(ref sFindNext, ref sReplaceNext, ref bReplaceAll, ref bMatchCase, ref bWholeWord);
 		}
 
-		public void TextFindNextClick(ref string FindStr, ref bool MatchCase, ref bool WholeWord, ref bool SearchDown)
+		public void TextFindNextClick(ref string sFindNext, ref bool bDown, ref bool bMatchCase, ref bool bWholeWord)
 		{
 			if (m_TextFindNextClickDelegate != null)
-				m_TextFindNextClickDelegate(ref FindStr, ref MatchCase, ref WholeWord, ref SearchDown);
+				m_TextFindNextClickDelegate(ref sFindNext, ref bDown, ref bMatchCase, ref bWholeWord);
 		}
 		
 		/// <summary>
-		/// Button and Shift are passed through as given; this class does not decode them.
+		/// Button and id are passed through as given; this class does not decode them.
 		/// </summary>
-		public void MouseUp(ref short Button, ref int Shift)
+		public void MouseUp(ref short Button, ref int id)
 		{
 			if (m_MouseUpDelegate != null)
-				m_MouseUpDelegate(ref Button, ref Shift);
+				m_MouseUpDelegate(ref Button, ref id);
 
 		}
-		public void MouseDblClick(ref short Button, ref int Shift)
+		public void MouseDblClick(ref short Button, ref int id)
 		{
 			if (m_MouseDblClickDelegate != null)
-				m_MouseDblClickDelegate(ref Button, ref Shift);
+				m_MouseDblClickDelegate(ref Button, ref id);
 
 		}
-		public void MouseDown(ref short Button, ref int Shift)
+		public void MouseDown(ref short Button, ref int id)
 		{
 			if (m_MouseDownDelegate != null)
-				m_MouseDownDelegate(ref Button, ref Shift);
+				m_MouseDownDelegate(ref Button, ref id);
 
 		}
 
