@@ -39,11 +39,11 @@ namespace GARNETOR
     }
 
     /// <summary>
-    /// Dispatch-only source interface (InterfaceType 2 is InterfaceIsIDispatch), so the control
+    /// Dispatch-only source interface, so the control
     /// raises each event by DispId; the GUID and DispIds must match its type library or events stop
     /// arriving.
     /// </summary>
-    [ComImport, TypeLibType((short)4240), Guid("8DD610B2-7070-4291-B464-F700BC238873"), InterfaceType((short)2)]
+    [ComImport, TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FNonExtensible), Guid("8DD610B2-7070-4291-B464-F700BC238873"), InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     public interface __MYOCX
     {
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(1)]

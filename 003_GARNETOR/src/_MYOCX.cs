@@ -7,15 +7,14 @@ namespace GARNETOR
 
     /// <summary>
     /// Identity of the control's dual dispatch interface. The Guid must match the registered type
-    /// library, or the cast from the control object fails. TypeLibType 0x10d0 is 0x1000 + 0x80 +
-    /// 0x40 + 0x10: dispatchable, non-extensible, dual and hidden. Because the interface is dual,
+    /// library, or the cast from the control object fails. Because the interface is dual,
     /// calls go through the vtable in declaration order. Reordering, inserting or removing members
     /// here shifts every later slot and sends calls to the wrong native method, even though each
     /// DispId stays correct for late binding. Every int that carries a window, menu, icon, process
     /// or thread handle is 32 bits wide, so the host process must run as x86 for these handles to
     /// round-trip.
     /// </summary>
-    [ComImport, Guid("DF2E47B2-7282-4F17-87DE-1BF4B95352D1"), TypeLibType((short) 0x10d0)]
+    [ComImport, Guid("DF2E47B2-7282-4F17-87DE-1BF4B95352D1"), TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable)]
     public interface _MYOCX
     {
         /// <summary>
