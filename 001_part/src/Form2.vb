@@ -1,4 +1,3 @@
-Imports System.IO
 Public Class Form2
 #Region " Windows 窗体设计器生成的代码 "
 

@@ -1,6 +1,5 @@
 Option Strict Off
 Option Explicit On 
-Imports VB = Microsoft.VisualBasic
 ''' <summary>
 ''' Input form for a river section made of a trapezoidal main channel plus floodplain. It checks
 ''' whether the design flow needs the floodplain at all, then searches for the depth whose total

@@ -1,5 +1,3 @@
-Imports System.IO
-
 Module 冲刷计算主模块
     Public anzDir As System.IO.Directory
     Public anzPath As String
