@@ -158,19 +158,19 @@ Public Class Form30
         Qc = Qp
         hp1 = hc
         Lc = bc1 + bc2 + bc
+        ' Trapezoid area (top + bottom) * depth / 2 less the pier blockage depth * Bd, and the
+        ' wetted perimeter: the bottom width plus both sloping bank lengths.
+        Ac = (Lc + bc) * hp1 / 2 - hp1 * bd
+        XLc = bc + (((bc1) ^ 2 + hp1 ^ 2) ^ 0.5) + ((bc2) ^ 2 + hp1 ^ 2) ^ 0.5
         ' When the top width exceeds ten times the depth, the mean depth, net area over top width, is
         ' used as the hydraulic radius; otherwise it is the net area divided by the wetted perimeter.
         If Lc > (10 * hp1) Then
-            Rc = ((Lc + bc) * hp1 / 2 - hp1 * bd) / Lc
+            Rc = Ac / Lc
         Else
-            ' Trapezoid area (top + bottom) * depth / 2 less the pier blockage depth * Bd, over
-            ' the bottom width plus both sloping bank lengths.
-            Rc = ((Lc + bc) * hp1 / 2 - hp1 * bd) / (bc + (((bc1) ^ 2 + hp1 ^ 2) ^ 0.5) + ((bc2) ^ 2 + hp1 ^ 2) ^ 0.5)
+            Rc = Ac / XLc
         End If
         ' Manning formula with mc = 1/n, e.g. mc = 40, Rc = 1, ic = 0.001 gives about 1.26 m/s.
         Vc = mc * Rc ^ (2 / 3) * ic ^ (1 / 2)
-        Ac = (Lc + bc) * hp1 / 2 - hp1 * bd
-        XLc = bc + (((bc1) ^ 2 + hp1 ^ 2) ^ 0.5) + ((bc2) ^ 2 + hp1 ^ 2) ^ 0.5
         Qc = Vc * Ac
         ' The full-depth flow is the largest this section can carry, so the search below only
         ' starts when the design flow fits within the bank depth Hc.
@@ -197,16 +197,16 @@ Public Class Form30
             ' The side widths Bc1 and Bc2 are entered at the full depth Hc, so they scale linearly
             ' with the trial depth, e.g. Bc1 = 6, Hc = 4, depth 2 gives a side width of 3.
             Lc = bc + bc1 * hp1 / hc + bc2 * hp1 / hc
+            ' The same net area and wetted perimeter as above, for the scaled widths at the trial
+            ' depth.
+            Ac = (Lc + bc) * hp1 / 2 - hp1 * bd
+            XLc = bc + (((bc1 * hp1 / hc) ^ 2 + hp1 ^ 2) ^ 0.5) + ((bc2 * hp1 / hc) ^ 2 + hp1 ^ 2) ^ 0.5
             If Lc > (10 * hp1) Then
-                Rc = ((Lc + bc) * hp1 / 2 - hp1 * bd) / Lc
+                Rc = Ac / Lc
             Else
-                Rc = ((Lc + bc) * hp1 / 2 - hp1 * bd) / (bc + (((bc1 * hp1 / hc) ^ 2 + hp1 ^ 2) ^ 0.5) + ((bc2 * hp1 / hc) ^ 2 + hp1 ^ 2) ^ 0.5)
+                Rc = Ac / XLc
             End If
             Vc = mc * Rc ^ (2 / 3) * ic ^ (1 / 2)
-            ' The same net area as above, recomputed for the scaled widths at the trial depth.
-            Ac = (Lc + bc) * hp1 / 2 - hp1 * bd
-            ' The wetted perimeter at the trial depth; it was first set at the full depth above.
-            XLc = bc + (((bc1 * hp1 / hc) ^ 2 + hp1 ^ 2) ^ 0.5) + ((bc2 * hp1 / hc) ^ 2 + hp1 ^ 2) ^ 0.5
             Qc = Vc * Ac
         Loop
         hp = hp1

@@ -85,20 +85,20 @@ Public Class Form32
         HT1 = 0
         HC1 = Hc
         WCXB = Bc1 + Bc2 + Bc
+        ' Trapezoid area less the pier blockage. Example: widths 14 and 10, Hc=2, bd=1 gives
+        ' 24-2=22 m².
+        XB1 = (WCXB + Bc) * HC1 / 2 - HC1 * bd
         ' Example: Bc1=2, Bc=10, Bc2=2 gives a surface width of 14. With Hc=1 and bd=0, R is the
         ' mean depth 12/14. With Hc=2 (14 < 20), R is area divided by wetted perimeter.
         If WCXB > 10 * HC1 Then  '水面宽度大于平均水深的十倍，水力半径等于平均水深
-            RC = ((WCXB + Bc) * HC1 / 2 - HC1 * bd) / WCXB
+            RC = XB1 / WCXB
         Else
             '水面宽度小于平均水深的十倍，水力半径等于过水面积/湿周
-            RC = ((WCXB + Bc) * HC1 / 2 - HC1 * bd) / (Bc + (Bc1 ^ 2 + Hc ^ 2) ^ 0.5 + (Bc2 ^ 2 + Hc ^ 2) ^ 0.5)
+            RC = XB1 / (Bc + (Bc1 ^ 2 + Hc ^ 2) ^ 0.5 + (Bc2 ^ 2 + Hc ^ 2) ^ 0.5)
         End If
         ' Manning velocity with mc entered as 1/n. Example: mc=40, R=2, ic=0.001 gives
         ' 40*1.587*0.0316 ≈ 2.01 m/s.
         WCHC = mc * RC ^ (2 / 3) * ic ^ 0.5
-        ' Trapezoid area less the pier blockage. Example: widths 14 and 10, Hc=2, bd=1 gives
-        ' 24-2=22 m².
-        XB1 = (WCXB + Bc) * HC1 / 2 - HC1 * bd
         QC1 = WCHC * XB1
         '如果河槽进去都不够，则说明此河道的河槽部分就够通过设计水深，所以，设计水位应在河槽之内。
         '此时调用有河槽没河滩的计算程序，重新输入Hc再过水深算一遍。
